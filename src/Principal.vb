@@ -266,7 +266,7 @@ Public Class Principal
                     ' double-click handler and all three store paths read: 0 date, 1 text, 2 id, 3
                     ' source, 4 user name, 5 creation time, 6 profile image URL.
                     dtvTimeLine.Rows.Add(statusTwitter.CreatedAtLocalTime, statusTwitter.Text, statusTwitter.ID, statusTwitter.Source, statusTwitter.User.Name, statusTwitter.CreatedAt, statusTwitter.User.ProfileImageUrl)
-                    ultimotweet = statusTwitter.CreatedAt
+                    ultimotweet = statusTwitter.CreatedAtLocalTime
                 Next
             End If
 
@@ -275,7 +275,7 @@ Public Class Principal
                     numreg = numreg + 1
                     tweetstotales = tweetstotales + 1
                     dtvTimeLine.Rows.Add(statusTwitter.CreatedAtLocalTime, statusTwitter.Text, statusTwitter.ID, statusTwitter.Source, statusTwitter.User.Name, statusTwitter.CreatedAtLocalTime, statusTwitter.User.ProfileImageUrl)
-                    ultimotweet = statusTwitter.CreatedAt
+                    ultimotweet = statusTwitter.CreatedAtLocalTime
                 Next
             End If
 
