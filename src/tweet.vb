@@ -87,6 +87,15 @@ Public Class tweet
 		End Try
 	End Sub
 
+	Private Sub linkCopy_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkCopy.LinkClicked
+		Try
+			Dim url As String = "http://twitter.com/" + nombre + "/status/" + idTweet
+			Clipboard.SetText(url)
+		Catch ex As Exception
+
+		End Try
+	End Sub
+
 	Private Sub FotoForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FotoForm.Click
 		Try
 			Dim url As String = "http://twitter.com/" + nombre

@@ -122,6 +122,16 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
+    Public Sub CopyLink_PutsTheTweetUrlOnTheClipboard()
+        Using t As New tweet("1002", "Usuario", "web", Date.Now, Date.Now, "texto", "")
+            t.Show()
+            Clipboard.Clear()
+            Ventana.Privado(t.linkCopy, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(t.linkCopy.Links(0)))
+            Assert.Equal("http://twitter.com/Usuario/status/1002", Clipboard.GetText())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ClickedLink_OnlyWebAddressesAreOpened()
         Using t As New tweet("1", "Usuario", "web", Date.Now, Date.Now, "texto", "")
             Dim destino = Function(texto As String) CType(Ventana.Privado(t, "enlace_web", texto), Uri)?.AbsoluteUri
