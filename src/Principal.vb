@@ -70,6 +70,7 @@ Public Class Principal
         Dim sql As String
         Dim sql2 As String
         Dim basedato As String
+        Dim sw As IO.StreamWriter = Nothing
 
         If favoritos.Checked <> True Then
             basedato = "lostweets"
@@ -90,7 +91,7 @@ Public Class Principal
         If dtvTimeLine.Rows.Count > 0 Then
             Try
 
-                Dim sw As New IO.StreamWriter(Application.StartupPath + "\Mistweets.txt", True)
+                sw = New IO.StreamWriter(Application.StartupPath + "\Mistweets.txt", True)
 
                 For x = 0 To dtvTimeLine.Rows.Count - 1
                     fechay = dtvTimeLine.Rows(x).Cells(0).Value
@@ -164,15 +165,19 @@ Public Class Principal
                 Dim Aviso As Object
                 Aviso = ex.Message
                 Select Case Aviso
-                    ' Only this exact message text is recognised. Any other wording or language
-                    ' falls through the Select and nothing is shown.
+                    ' Only this exact message text gets the ODBC advice. Any other error is shown
+                    ' with its own message.
                     Case "ERROR [IM002] [Microsoft][Administrador de controladores ODBC] No se encuentra el nombre del origen de datos y no se especificó ningún controlador predeterminado"
                         MsgBox("Lo siento. Fallo la cadena de conexion con la base. Esta ejecuntando Windows 7 version 64 bits y no posee soporte para ODBC. Ver solucion, pantalla entrada.", MsgBoxStyle.Critical)
                         MsgBox("Como alternativa puedes crear un fichero de los tweets generados para Mysql." & vbCr & "Con el botón lateral.")
                         BSQL.Visible = True
+                    Case Else
+                        MsgBox("Lo siento. No se pudieron almacenar los tweets en la base." & vbCr & ex.Message, MsgBoxStyle.Critical)
                 End Select
+                If sw IsNot Nothing Then sw.Close()
             End Try
         End If
+        connection.Close()
 
     End Sub
 
@@ -565,6 +570,7 @@ Public Class Principal
                 Dim sql As String
                 Dim sql2 As String
                 Dim basedato As String
+                Dim sw As IO.StreamWriter = Nothing
 
                 If favoritos.Checked <> True Then
                     basedato = "lostweets"
@@ -579,7 +585,7 @@ Public Class Principal
                     ' stripped text already exist, and only inserted rows reach Mistweets.txt.
                     Try
 
-                        Dim sw As New IO.StreamWriter(Application.StartupPath + "\Mistweets.txt", True)
+                        sw = New IO.StreamWriter(Application.StartupPath + "\Mistweets.txt", True)
 
                         For x = 0 To dtvTimeLine.Rows.Count - 1
                             fechay = dtvTimeLine.Rows(x).Cells(0).Value
@@ -652,7 +658,11 @@ Public Class Principal
                                 MsgBox("Lo siento. Fallo la cadena de conexion con la base. Esta ejecuntando Windows 7 version 64 bits y no posee soporte para ODBC. Ver solucion, pantalla entrada.", MsgBoxStyle.Critical)
                                 MsgBox("Como alternativa puedes crear un fichero de los tweets generados para Mysql." & vbCr & "Con el botón lateral.")
                                 BSQL.Visible = True
+                            Case Else
+                                MsgBox("Lo siento. No se pudieron almacenar los tweets en la base." & vbCr & ex.Message, MsgBoxStyle.Critical)
                         End Select
+                        If sw IsNot Nothing Then sw.Close()
+                        connection.Close()
                     End Try
                 End If
             End If
@@ -726,10 +736,9 @@ Public Class Principal
             sw.WriteLine("fecha DATETIME,")
             sw.WriteLine("origen VARCHAR(254),")
 
-            ' With fecha as the only key, INSERT IGNORE drops any later row with the same
-            ' timestamp to the second, even a different post. It also makes replaying the appended
-            ' inserts harmless.
-            sw.WriteLine("PRIMARY KEY(fecha)")
+            ' With the tweet id as the key, INSERT IGNORE makes replaying the appended inserts
+            ' harmless, and two posts from the same second are both kept.
+            sw.WriteLine("PRIMARY KEY(id)")
             sw.WriteLine(") ENGINE=InnoDB;")
             sw.Close()
             sw = Nothing
