@@ -1,4 +1,4 @@
-Imports Twitter
+Imports TwitterVB2
 Imports System.Text.RegularExpressions
 Public Class tweet
 
