@@ -162,9 +162,7 @@ Public Class Principal
                 BSQL.Visible = True
 
             Catch ex As Exception
-                Dim Aviso As Object
-                Aviso = ex.Message
-                Select Case Aviso
+                Select Case ex.Message
                     ' Only this exact message text gets the ODBC advice. Any other error is shown
                     ' with its own message.
                     Case "ERROR [IM002] [Microsoft][Administrador de controladores ODBC] No se encuentra el nombre del origen de datos y no se especificó ningún controlador predeterminado"
@@ -235,8 +233,6 @@ Public Class Principal
     ''' Timer1 tick while automatic loading is on.
     ''' </summary>
     Sub llenarDGVTimeLine()
-        Dim twitterAPIA As New TwitterVB2.TwitterAPI
-        Dim I As Integer
         Dim numFilas As Integer
         Dim fechaFila As DateTime
 
@@ -341,8 +337,6 @@ Public Class Principal
     ''' </summary>
     Private Sub dtvTimeLine_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtvTimeLine.CellDoubleClick
         Try
-            Dim columnIndex As Integer
-            Dim RowIndex As Integer
             Dim id As String
             Dim user As String
             Dim fuenteTweet As String
@@ -350,9 +344,6 @@ Public Class Principal
             Dim fecha As Date
             Dim fecha2 As Date
             Dim imagenurl As String
-
-            columnIndex = e.ColumnIndex
-            RowIndex = e.RowIndex
 
             'Capturar dato
             id = dtvTimeLine.CurrentRow.Cells(2).Value
@@ -391,10 +382,9 @@ Public Class Principal
 
         'Capturar el resultado de la url y mapearlo, para devolver el PIN al usuario.
         Try
-            Dim url As String = requestUri
             ' If the browser cannot be started, the error is ignored and the PIN prompt still
             ' appears.
-            System.Diagnostics.Process.Start(url)
+            System.Diagnostics.Process.Start(requestUri)
         Catch ex As Exception
         End Try
 
@@ -535,7 +525,7 @@ Public Class Principal
 
     Private Sub BMDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BMDB.Click
 
-        Dim Avisosn As String
+        Dim Avisosn As MsgBoxResult
         Dim rutabase As String
 
         'Informar accion.
@@ -651,9 +641,7 @@ Public Class Principal
                         BSQL.Visible = True
 
                     Catch ex As Exception
-                        Dim Aviso As Object
-                        Aviso = ex.Message
-                        Select Case Aviso
+                        Select Case ex.Message
                             Case "ERROR [IM002] [Microsoft][Administrador de controladores ODBC] No se encuentra el nombre del origen de datos y no se especificó ningún controlador predeterminado"
                                 MsgBox("Lo siento. Fallo la cadena de conexion con la base. Esta ejecuntando Windows 7 version 64 bits y no posee soporte para ODBC. Ver solucion, pantalla entrada.", MsgBoxStyle.Critical)
                                 MsgBox("Como alternativa puedes crear un fichero de los tweets generados para Mysql." & vbCr & "Con el botón lateral.")
@@ -751,7 +739,7 @@ Public Class Principal
         If System.IO.File.Exists(Application.StartupPath & "\" & basedato & ".sql") = True Then
 
             Dim rutasql As String
-            Dim Avisosn As Integer
+            Dim Avisosn As MsgBoxResult
 
             MsgBox("Añadiendo datos al fichero de Base de datos MYSQL en " & basedato + ".sql", MsgBoxStyle.Information)
             Dim sw As New IO.StreamWriter(Application.StartupPath & "\" & basedato & ".sql", True)
