@@ -481,7 +481,7 @@ Public Class Principal
         tweetstotales = 0
         Estado.Text = "Estado actual: Acceso válido."
         Estado.ForeColor = Color.Green
-        ultimotweet = "#1/1/1990#"
+        ultimotweet = #1/1/1990#
         InfoDobleclic.Visible = True
     End Sub
 
