@@ -11,7 +11,7 @@ Imports System.IO
 ''' </summary>
 Public Class Principal
 
-#Region "Ɗecaraciones lógicas: Nombres de Tweeter de conexión a una cuenta"
+#Region "Declaraciones lógicas: Nombres de Tweeter de conexión a una cuenta"
     'Creación de una instancia de un elemento de la clase TwitterAPI herramienta.
     Public t As New TwitterAPI
 
@@ -354,8 +354,8 @@ Public Class Principal
             texto = dtvTimeLine.CurrentRow.Cells(1).Value
             imagenurl = dtvTimeLine.CurrentRow.Cells(6).Value
 
-            Dim sw As New tweet(id, user, fuenteTweet, fecha, fecha2, texto, imagenurl)
-            sw.ShowDialog()
+            Dim ventana As New tweet(id, user, fuenteTweet, fecha, fecha2, texto, imagenurl)
+            ventana.ShowDialog()
 
         Catch ex As Exception
 
@@ -422,7 +422,7 @@ Public Class Principal
         about.Show()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Carga.Click
+    Private Sub Carga_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Carga.Click
         llenarDGVTimeLine()
     End Sub
 
@@ -509,13 +509,13 @@ Public Class Principal
 
     End Sub
 
-    Private Sub ToolStripTextBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles separador1.Click
+    Private Sub separador1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles separador1.Click
     End Sub
 
     '
     'Parada de proceso.
     '
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bparada.Click
+    Private Sub Bparada_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bparada.Click
         'Click sobre parar el timer
         Timer1.Enabled = False
         ' CargaA stays checked here, so unchecking it later only changes the status text.
